@@ -87,10 +87,10 @@ Public Class eng_classic
         ' Seeds Rnd from the system timer so each run gives a different sequence.
         Randomize()
         Dim Numero As Integer
-        Dim minimo As Integer = 0
+        Dim minimo As Integer = 1
         Dim massimo As Integer = 25
         For i = 1 To 25
-            ' Int(26 * Rnd) gives 0 to 25; for example, Rnd = 0.5 gives 13. Only the value from
+            ' Int(25 * Rnd + 1) gives 1 to 25; for example, Rnd = 0.5 gives 13. Only the value from
             ' the last pass reaches the checks below.
             Numero = Int((massimo - minimo + 1) * Rnd + minimo)
         Next i
@@ -99,7 +99,7 @@ Public Class eng_classic
         'Nick 1-------------------
         If Numero = 1 Then
             ' Before any element is chosen aggiungielemento is Nothing, and + joins it as an empty
-            ' string. A draw of 0 matches no pattern, so the box keeps its previous text.
+            ' string.
             nickfinale.Text = "(¯`·._)(¯`·._)(¯`·._) " + aggiungielemento + " (¯`·._)(¯`·._)(¯`·._)"
         End If
         '--------------------

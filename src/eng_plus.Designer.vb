@@ -227,7 +227,7 @@ Partial Class eng_plus
         Me.stiledeltesto.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.stiledeltesto.ForeColor = System.Drawing.Color.Black
         Me.stiledeltesto.FormattingEnabled = True
-        Me.stiledeltesto.Items.AddRange(New Object() {"Barred", "Italics", "Underline", "Bold", "Italics+Sbarrato", "Italics+Barred", "Italics+Bold", "Barred+Underline", "Barred+Bold", "Underline+Bold", "Italics+Barred+Underline", "Barred+Italics+Bold", "Underline+Bold+Italics", "Italics+Barred+Underline+Bold"})
+        Me.stiledeltesto.Items.AddRange(New Object() {"None", "Barred", "Italics", "Underline", "Bold", "Italics+Sbarrato", "Italics+Barred", "Italics+Bold", "Barred+Underline", "Barred+Bold", "Underline+Bold", "Italics+Barred+Underline", "Barred+Italics+Bold", "Underline+Bold+Italics", "Italics+Barred+Underline+Bold"})
         Me.stiledeltesto.Location = New System.Drawing.Point(227, 479)
         Me.stiledeltesto.Name = "stiledeltesto"
         Me.stiledeltesto.Size = New System.Drawing.Size(197, 21)

@@ -44,11 +44,10 @@ Public Class eng_plus
         Dim max, min, i As Integer
         ' Randomize seeds Rnd from the system timer, so each click gives a different sequence.
         Randomize()
-        min = 0
+        min = 1
         max = 25
 
-        ' Int(26 * Rnd()) gives 0 to 25 inclusive. Only the draw from the last pass is kept. A
-        ' result of 0 matches no frame, so casuale keeps its previous text.
+        ' Int(25 * Rnd() + 1) gives 1 to 25 inclusive. Only the draw from the last pass is kept.
         For i = 1 To 25
             select_gene = (Int((max - min + 1) * Rnd() + min))
         Next i

@@ -36,15 +36,14 @@ Public Class ita_plus
 
         Dim Valore_random, conteggio As Integer, Valore_limite, Valore_start As Integer
 
-        Valore_start = 0 'Inizio
+        Valore_start = 1 'Inizio
 
 
         Valore_limite = 25 'Limite massimo
 
         ' Rnd is drawn 25 times, but only the last draw is kept.
         For conteggio = 1 To 25 'Inizio estrazione
-            ' Int((25 - 0 + 1) * Rnd()) + 0 gives 0 to 25. A 0 matches no branch below, so casuale
-            ' keeps its previous text.
+            ' Int((25 - 1 + 1) * Rnd()) + 1 gives 1 to 25, one value for each frame below.
             Valore_random = Int((Valore_limite - Valore_start + 1) * Rnd()) + Valore_start
         Next
 
@@ -278,6 +277,9 @@ Public Class ita_plus
             ' aggiungielemento is only set here, so Genera frames whatever name and emoticon were
             ' current at the last mouse move, not at the click.
             aggiungielemento = nomebox.Text
+        End If
+        If elemento.SelectedItem = "Mezzaluna" Then
+            aggiungielemento = "(S) " + nomebox.Text + " (S)"
         End If
         If elemento.SelectedItem = "Stella" Then
             aggiungielemento = "(*) " + nomebox.Text + " (*)"
