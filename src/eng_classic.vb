@@ -20,10 +20,9 @@ Public Class eng_classic
 
     '-----------------------------------
     '--Aggiungi elemento al nome
-    Private Sub elemento_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles elemento.SelectedIndexChanged
+    Private Sub elemento_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles elemento.SelectedIndexChanged, nomebox.TextChanged
         ' Each item is matched by its exact display text, so renaming an entry in the designer
-        ' list stops its branch from matching. The name is copied when the selection changes, so
-        ' later edits to nomebox are not picked up until another item is chosen.
+        ' list stops its branch from matching. The name is copied again whenever nomebox changes.
         If elemento.SelectedItem = "No element" Then
             aggiungielemento = nomebox.Text
         End If
@@ -50,6 +49,10 @@ Public Class eng_classic
         '----------------------------
         If elemento.SelectedItem = "Rainbow" Then
             aggiungielemento = "(R) " + nomebox.Text + " (R)"
+        End If
+        '---------------------------
+        If elemento.SelectedItem = "Note" Then
+            aggiungielemento = "(8) " + nomebox.Text + " (8)"
         End If
         '---------------------------
         If elemento.SelectedItem = "Letter" Then

@@ -52,9 +52,10 @@ Public Class eng_plus
             select_gene = (Int((max - min + 1) * Rnd() + min))
         Next i
 
+        ' Rebuilds aggiungielemento from the current name and element before it is framed.
+        plus_MouseMove(Nothing, Nothing)
+
         If select_gene = 1 Then
-            ' aggiungielemento is built in plus_MouseMove, not here. If the mouse has not moved
-            ' over the form since the name or element changed, the frame wraps the older value.
             casuale.Text = "(¯`·._)(¯`·._)(¯`·._) " + aggiungielemento + " (¯`·._)(¯`·._)(¯`·._)"
         End If
 
@@ -212,6 +213,10 @@ Public Class eng_plus
 
         If elemento.SelectedItem = "Rainbow" Then
             aggiungielemento = "(R) " + nomebox.Text + " (R)"
+        End If
+
+        If elemento.SelectedItem = "Note" Then
+            aggiungielemento = "(8) " + nomebox.Text + " (8)"
         End If
 
         If elemento.SelectedItem = "Letter" Then

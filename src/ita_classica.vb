@@ -1,7 +1,7 @@
 Public Class ita_classica
     ''' <summary>
-    ''' Name already wrapped in the chosen symbol. It is rebuilt only when the selection changes, so
-    ''' edits to nomebox made afterwards are not picked up until another item is chosen.
+    ''' Name already wrapped in the chosen symbol. It is rebuilt when the selection or nomebox
+    ''' changes.
     ''' </summary>
     Dim aggiungielemento As String
 
@@ -20,7 +20,7 @@ Public Class ita_classica
     ''' Each branch wraps the current name in a symbol code on both sides. For example, "Cuore" with
     ''' the name "Anna" gives "(L) Anna (L)".
     ''' </summary>
-    Private Sub elemento_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles elemento.SelectedIndexChanged
+    Private Sub elemento_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles elemento.SelectedIndexChanged, nomebox.TextChanged
         If elemento.SelectedItem = "Nessuno" Then
             aggiungielemento = nomebox.Text
         End If
@@ -47,6 +47,10 @@ Public Class ita_classica
 
         If elemento.SelectedItem = "Arcobaleno" Then
             aggiungielemento = "(R) " & nomebox.Text & " (R)"
+        End If
+
+        If elemento.SelectedItem = "Nota" Then
+            aggiungielemento = "(8) " & nomebox.Text & " (8)"
         End If
 
         If elemento.SelectedItem = "Lettera" Then

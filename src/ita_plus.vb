@@ -47,6 +47,9 @@ Public Class ita_plus
             Valore_random = Int((Valore_limite - Valore_start + 1) * Rnd()) + Valore_start
         Next
 
+        ' Rebuilds aggiungielemento from the current name and emoticon before it is framed.
+        plus_MouseMove(Nothing, Nothing)
+
         If Valore_random = 1 Then
             casuale.Text = "(¯`·._)(¯`·._)(¯`·._) " + aggiungielemento + " (¯`·._)(¯`·._)(¯`·._)"
         End If
@@ -274,8 +277,7 @@ Public Class ita_plus
             nomebox.Text = "Inserisci un nome"
         End If
         If elemento.SelectedItem = "Nessuno" Then
-            ' aggiungielemento is only set here, so Genera frames whatever name and emoticon were
-            ' current at the last mouse move, not at the click.
+            ' Genera runs this handler too, so it frames the name and emoticon current at the click.
             aggiungielemento = nomebox.Text
         End If
         If elemento.SelectedItem = "Mezzaluna" Then
@@ -295,6 +297,9 @@ Public Class ita_plus
         End If
         If elemento.SelectedItem = "Arcobaleno" Then
             aggiungielemento = "(R) " + nomebox.Text + " (R)"
+        End If
+        If elemento.SelectedItem = "Nota" Then
+            aggiungielemento = "(8) " + nomebox.Text + " (8)"
         End If
         If elemento.SelectedItem = "Lettera" Then
             aggiungielemento = "(E) " + nomebox.Text + " (E)"

@@ -30,6 +30,23 @@ Public Class GeneratorTests
     End Sub
 
     <Test>
+    Public Sub ClassicFramesANameTypedAfterTheNoteWasChosen()
+        Dim english = Forms.eng_classic
+        english.Show()
+        english.elemento.SelectedItem = "Note"
+        english.nomebox.Text = "Anna"
+        english.genera.PerformClick()
+        StringAssert.Contains(" (8) Anna (8) ", english.nickfinale.Text)
+
+        Dim italian = Forms.ita_classica
+        italian.Show()
+        italian.elemento.SelectedItem = "Nota"
+        italian.nomebox.Text = "Anna"
+        italian.genera.PerformClick()
+        StringAssert.Contains(" (8) Anna (8) ", italian.nickfinale.Text)
+    End Sub
+
+    <Test>
     Public Sub ClassicAsksForANameBeforeAnElement()
         Dim english = Forms.eng_classic
         english.Show()
@@ -118,6 +135,11 @@ Public Class GeneratorTests
         StringAssert.Contains(" (S) Anna (S) ", plus.casuale.Text)
         MoveMouseOver(plus)
         Assert.AreEqual(plus.casuale.Text, plus.nickfinale.Text)
+
+        plus.elemento.SelectedItem = "Nota"
+        MoveMouseOver(plus)
+        plus.genera.PerformClick()
+        StringAssert.Contains(" (8) Anna (8) ", plus.casuale.Text)
     End Sub
 
     <Test>
