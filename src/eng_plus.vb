@@ -280,7 +280,7 @@ Public Class eng_plus
         End If
 
         If stiledeltesto.SelectedItem = "Italics+Barred" Then
-            nickultimato = "[i][u]" + secondopass + "[/u][/i]"
+            nickultimato = "[i][s]" + secondopass + "[/s][/i]"
         End If
 
         If stiledeltesto.SelectedItem = "Italics+Bold" Then
@@ -304,7 +304,7 @@ Public Class eng_plus
         End If
 
         If stiledeltesto.SelectedItem = "Barred+Italics+Bold" Then
-            nickultimato = "[s][b][u]" + secondopass + "[/u][/b][/s]"
+            nickultimato = "[s][b][i]" + secondopass + "[/i][/b][/s]"
         End If
 
         If stiledeltesto.SelectedItem = "Underline+Bold+Italics" Then

@@ -108,6 +108,13 @@ Public Class GeneratorTests
         plus.coloredeltestoa.SelectedItem = "Red"
         MoveMouseOver(plus)
         Assert.AreEqual("[b][a=1][c=12]" & frame & "[/c=4][/a=0][/b]", plus.nickfinale.Text)
+
+        plus.stiledeltesto.SelectedItem = "Italics+Barred"
+        MoveMouseOver(plus)
+        Assert.AreEqual("[i][s][a=1][c=12]" & frame & "[/c=4][/a=0][/s][/i]", plus.nickfinale.Text)
+        plus.stiledeltesto.SelectedItem = "Barred+Italics+Bold"
+        MoveMouseOver(plus)
+        Assert.AreEqual("[s][b][i][a=1][c=12]" & frame & "[/c=4][/a=0][/i][/b][/s]", plus.nickfinale.Text)
     End Sub
 
     <Test>
