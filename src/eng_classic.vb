@@ -10,7 +10,7 @@ Public Class eng_classic
     Private Sub eng_classic_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         iniziale.Close()
     End Sub
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles back.Click
+    Private Sub back_Click(sender As System.Object, e As System.EventArgs) Handles back.Click
         ' Hide rather than Close, so FormClosed is not raised and iniziale stays open for
         ' scelta_eng.
         Me.Hide()

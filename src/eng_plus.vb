@@ -28,7 +28,7 @@ Public Class eng_plus
     ''' Hiding, rather than closing, keeps the selections and avoids triggering FormClosed, which
     ''' would close iniziale.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles back.Click
+    Private Sub back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles back.Click
         Me.Hide()
         scelta_eng.Show()
 

@@ -9,7 +9,7 @@ Public Class ita_classica
         iniziale.Close()
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles indietro.Click
+    Private Sub indietro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles indietro.Click
         ' Hiding rather than closing keeps FormClosed from firing, so iniziale stays open and this
         ' form keeps its fields for when it is shown again.
         Me.Hide()
@@ -86,7 +86,7 @@ Public Class ita_classica
     ''' A pattern is applied first, and the checks at the end overwrite it. Because the name checks
     ''' come last, a missing name outranks a missing element.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles genera.Click
+    Private Sub genera_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles genera.Click
 
         ' Seeds Rnd from the system timer so each run gives a different sequence.
         Randomize()

@@ -12,7 +12,7 @@ Public Class ita_plus
     Dim primopass As String
     Dim secondopass As String
     Dim aggiungielemento As String
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles indietro.Click
+    Private Sub indietro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles indietro.Click
         ' Hide rather than Close, so FormClosed does not fire and iniziale stays open while
         ' scelta_ita is shown.
         Me.Hide()
@@ -27,7 +27,7 @@ Public Class ita_plus
 
     End Sub
 
-    Private Sub Button1_Click_3(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles genera.Click
+    Private Sub genera_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles genera.Click
 
         ' Randomize seeds Rnd from the system timer, so each run gives a different sequence of
         ' frames.
