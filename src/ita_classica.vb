@@ -99,7 +99,7 @@ Public Class ita_classica
             ' Rnd is in [0, 1), so Int(25 * Rnd + 1) is always between 1 and 25. For example,
             ' 0.999 gives 25.975, which becomes 25. Only the value from the last pass is used
             ' below.
-            Num = CInt(Int((Massimo - Minimo + 1) * Rnd() + Minimo))
+            Num = Int((Massimo - Minimo + 1) * Rnd() + Minimo)
             I += 1
         Loop While I <= 25
 
